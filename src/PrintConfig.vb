@@ -1,0 +1,124 @@
+Imports System.Drawing.Printing
+Imports System.IO
+
+
+Module PrintConfig
+
+    Private printFont As Font
+    Private streamToPrint As StreamReader
+    Private PageNum As Integer
+    Private PrintPreviewDialog1 As New PrintPreviewDialog()
+
+    Public Sub Prepare()
+    End Sub
+
+    ''' <summary>
+    ''' Every print or preview run starts again at page 1 and reads the temp listing from its first
+    ''' line.
+    ''' </summary>
+    Private Sub pd_BeginPrint(ByVal sender As Object, ByVal ev As System.Drawing.Printing.PrintEventArgs)
+        PageNum = 0
+        streamToPrint = New StreamReader(Application.StartupPath & "\" & "PrintConfigTemp.hgm")
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Closes the reader opened in pd_BeginPrint. The finished message appears only for printer
+    ''' output that was not cancelled, never for preview.
+    ''' </summary>
+    Private Sub pd_EndPrint(ByVal sender As Object, ByVal ev As System.Drawing.Printing.PrintEventArgs)
+
+        streamToPrint.Close()
+
+        If ev.PrintAction = PrintAction.PrintToPrinter Then
+            If ev.Cancel = False Then
+                MsgBox(Info(info_Text.打印完毕), MsgBoxStyle.Information, Info(info_Text.提示))
+            End If
+
+
+        End If
+    End Sub
+
+    Private Sub pd_PrintPage(ByVal sender As Object, ByVal ev As System.Drawing.Printing.PrintPageEventArgs)
+        Dim count As Integer = 0
+        Dim Err_num As Single = 0
+        Dim PageLine As Integer = 0
+        Dim left As Single = ev.MarginBounds.Left - 20
+        Dim top As Single = ev.MarginBounds.Top - 50
+        Dim line As String = Nothing
+
+        ' Rows per column plus two, because the text starts 50 units above the margin, then
+        ' doubled for two columns. Example: margin height 900 and font height 18 give 52 rows per
+        ' column and 104 per page.
+        PageLine = 2 * (CInt(ev.MarginBounds.Height / printFont.GetHeight(ev.Graphics)) + 2)
+
+
+        PageNum = PageNum + 1
+
+        ev.Graphics.DrawString(ModName & " Config", New Font("Arial", 14), Brushes.Black, _
+                                   left, 10, New StringFormat())
+
+
+        ev.Graphics.DrawString("Page:" & PageNum, New Font("Arial", 10), Brushes.Black, _
+                       ev.MarginBounds.Width - 50, 30, New StringFormat())
+
+
+        While count < PageLine
+            line = streamToPrint.ReadLine()
+            If line Is Nothing Then
+                Exit While
+            End If
+            ' The first half of the rows goes in the left column. The rest goes 350 units to the
+            ' right, starting again at top.
+            If count < PageLine / 2 Then
+                Err_num = top + count * (printFont.GetHeight(ev.Graphics) + 1)
+
+                ev.Graphics.DrawString(line, printFont, Brushes.Black, _
+                                   left, Err_num, New StringFormat())
+
+
+            Else
+                Err_num = top + (count - PageLine / 2) * (printFont.GetHeight(ev.Graphics) + 1)
+                ev.Graphics.DrawString(line, printFont, Brushes.Black, _
+                                   left + 350, Err_num, New StringFormat())
+
+            End If
+            count = count + 1
+        End While
+
+
+        ' This is checked after reading, so a listing that ends exactly on a page boundary adds no
+        ' blank page.
+        If Not (streamToPrint.EndOfStream) Then
+
+            ev.HasMorePages = True
+
+        Else
+
+            ev.HasMorePages = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' N = 1 means enabled, and any other value reads as disabled. Only 简体中文 gets Chinese text;
+    ''' every other LanguageSoft value gets English.
+    ''' </summary>
+    Private Function GetEnable(ByVal N As UShort) As String
+        If LanguageSoft = Language.简体中文 Then
+            If N = 1 Then
+                Return ("使能")
+            Else
+                Return ("不使能")
+            End If
+
+        Else
+            If N = 1 Then
+                Return ("Enable")
+            Else
+                Return ("Disable")
+            End If
+        End If
+    End Function
+
+End Module
