@@ -50,6 +50,7 @@ Public Class Frm_Module_SG363_2G
             ' Splits the interval back into the same two entries, high word first.
             .ConfigList(8).IndataValue = EditConfig_7.CValue >> 16
             .ConfigList(7).IndataValue = EditConfig_7.CValue And &HFFFF&
+            .ConfigList(1).IndataValue = Cuint16(ComboBox1.SelectedIndex)
 
             Select Case ComboBox1.SelectedIndex
                 Case -2

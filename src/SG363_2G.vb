@@ -144,7 +144,7 @@ Public Class SG363_2G
     Define.fr.Text = e.Node.Text
     My.Forms.FrmMain.Label1.Text = "      " + Define.fr.Text
     Define.fr.AutoScroll = True
-    Define.fr.AutoSize = True
+    Define.fr.AutoSize = False
     Define.fr.AutoSizeMode = AutoSizeMode.GrowAndShrink
     ' Set before Show so the page opens inside the main window, maximised and without its own
     ' control box.

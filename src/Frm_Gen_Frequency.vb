@@ -1,0 +1,3 @@
+Public Class Frm_Gen_Frequency
+    Inherits System.Windows.Forms.Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Frm_Gen_Voltage
+    Inherits System.Windows.Forms.Form
+End Class
