@@ -38,26 +38,26 @@ Partial Class EditConfig_
         '
         Me.NumericUpDown1.Location = New System.Drawing.Point(130, 3)
         Me.NumericUpDown1.Name = "NumericUpDown1"
-        Me.NumericUpDown1.Size = New System.Drawing.Size(100, 21)
+        Me.NumericUpDown1.Size = New System.Drawing.Size(90, 21)
         Me.NumericUpDown1.TabIndex = 0
         '
         'LabelUnit
         '
         Me.LabelUnit.AutoSize = True
-        Me.LabelUnit.Location = New System.Drawing.Point(233, 7)
+        Me.LabelUnit.Location = New System.Drawing.Point(223, 7)
         Me.LabelUnit.Name = "LabelUnit"
         '
         'LabelRange
         '
         Me.LabelRange.AutoSize = True
-        Me.LabelRange.Location = New System.Drawing.Point(290, 7)
+        Me.LabelRange.Location = New System.Drawing.Point(350, 7)
         Me.LabelRange.Name = "LabelRange"
         '
         'LabelView
         '
         Me.LabelView.AutoSize = True
         Me.LabelView.ForeColor = System.Drawing.Color.Blue
-        Me.LabelView.Location = New System.Drawing.Point(430, 7)
+        Me.LabelView.Location = New System.Drawing.Point(480, 7)
         Me.LabelView.Name = "LabelView"
         '
         'EditConfig_

@@ -29,4 +29,31 @@ Public Class MainWindowTests
                 Assert.Equal(1234L, CType(Define.fr, Frm_Load_SG636_2G).EditConfig_2.CValue)
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub LanguageRelabelsTheTreeAndReopensThePage()
+        Run(Sub()
+                Dim Main As FrmMain = MainForm()
+                ChooseNode(Main, "负载")
+                CType(Define.fr, Frm_Load_SG636_2G).EditConfig_2.CValue = 321
+                Main.SetLanguage(Define.Language.英文)
+                Assert.Equal("Load", Define.fr.Text)
+                Assert.Equal("File", Main.FileToolStripMenuItem.Text)
+                Assert.Equal(321L, CType(Define.fr, Frm_Load_SG636_2G).EditConfig_2.CValue)
+                Main.SetLanguage(Define.Language.简体中文)
+                Assert.Equal("负载", Main.TreeView1.SelectedNode.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ChoosingTheModelAgainStartsAFreshConfigurationWithoutThePagesEdits()
+        Run(Sub()
+                Dim Main As FrmMain = MainForm()
+                ChooseNode(Main, "负载")
+                CType(Define.fr, Frm_Load_SG636_2G).EditConfig_2.CValue = 999
+                Main.CMM3663GToolStripMenuItem.PerformClick()
+                Assert.Equal(Initvalue_SG363_2G.InitValue_Load(1), ContrConfig.BigConfigList(6).ConfigList(1).IndataValue)
+                Assert.True(Main.CMM3663GToolStripMenuItem.Checked)
+            End Sub)
+    End Sub
 End Class

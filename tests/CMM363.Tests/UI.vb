@@ -24,11 +24,13 @@ Module UI
     End Sub
 
     ''' <summary>
-    ''' The main window as the program starts it: the UI thread's default instance, shown.
+    ''' The main window as the program starts it: the UI thread's default instance, shown, with
+    ''' a fresh configuration of the model, as choosing the model gives.
     ''' </summary>
     Public Function MainForm() As FrmMain
         Dim Main As FrmMain = CMM363.My.MyProject.Forms.FrmMain
         Main.Show()
+        Main.CMM3663GToolStripMenuItem.PerformClick()
         Return Main
     End Function
 
@@ -39,4 +41,38 @@ Module UI
         Main.TreeView1.SelectedNode = Main.TreeView1.Nodes.Find(Key, True)(0)
         Application.DoEvents()
     End Sub
+
+    ''' <summary>
+    ''' Runs Job and answers each message box it shows with Answer; returns the boxes' texts.
+    ''' </summary>
+    Public Function Answering(ByVal Answer As DialogResult, ByVal Job As Action) As List(Of String)
+        Dim Texts As New List(Of String)
+        Dim Clock As New Timer With {.Interval = 50}
+        AddHandler Clock.Tick, Sub()
+                                   For Each Box As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+                                       If Box.GetType().Name = "MessageBoxForm" AndAlso Box.Visible Then
+                                           Texts.Add(CStr(Box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Box)))
+                                           Box.DialogResult = Answer
+                                       End If
+                                   Next
+                               End Sub
+        Clock.Start()
+        Try
+            Job()
+        Finally
+            Clock.Dispose()
+        End Try
+        Return Texts
+    End Function
+
+    ''' <summary>
+    ''' Points the controller stand-in at a copy of the shipped register file with Lines
+    ''' ("register value") added after it, which override; returns the copy's path.
+    ''' </summary>
+    Public Function UseController(ByVal ParamArray Lines() As String) As String
+        Dim Path As String = IO.Path.GetTempFileName()
+        IO.File.WriteAllLines(Path, IO.File.ReadAllLines(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "registers.txt")).Concat(Lines).ToArray())
+        Environment.SetEnvironmentVariable("CMM363_REGISTERS", Path)
+        Return Path
+    End Function
 End Module
