@@ -610,12 +610,24 @@ L6:
     Public Function IsAllAscii(Str As String) As Boolean
         Dim I As Integer
         For I = 1 To Len(Str)
-            If Asc(Mid(Str, I, 1)) < 0 Or Asc(Mid(Str, I, 1)) > 127 Then
+            If AscW(Mid(Str, I, 1)) < 0 Or AscW(Mid(Str, I, 1)) > 127 Then
                 Return False
             End If
         Next
         Return True
     End Function
+    ''' <summary>
+    ''' Stores a text box's text as CharToAscii does when IsAllAscii allows it; otherwise the text is
+    ''' refused with a message and the box shows the stored text again.
+    ''' </summary>
+    Public Sub CharToAsciiChecked(Box As TextBox, ConfigList As List(Of Config), Count As Integer, StartIndex As Integer)
+        If IsAllAscii(Box.Text) Then
+            CharToAscii(ConfigList, Count, StartIndex, Box.Text)
+        Else
+            MsgBox(Info(info_Text.包含非法字符), MsgBoxStyle.Exclamation, Info(info_Text.提示))
+            Box.Text = AsciiToChar(ConfigList, Count, StartIndex)
+        End If
+    End Sub
     ''' <summary>
     ''' Each word stores one UTF-16 code unit. The text is cut at Count and zero-filled after that.
     ''' </summary>
@@ -642,7 +654,7 @@ L6:
         For I = 0 To Count - 1
             Str = Str & ChrW(ConfigList(StartIndex + I).IndataValue)
         Next
-        UnicodeToChar = Trim(Str)
+        UnicodeToChar = Trim(Str.Replace(ChrW(0), ""))
     End Function
 
     Public Sub SetMenuSelect(StrName As String)

@@ -13,8 +13,9 @@ Public Class FrmMain
         PortToolStripComboBox.Items.AddRange(IO.Ports.SerialPort.GetPortNames())
         PortToolStripComboBox.Items.Add("USB")
         PortToolStripComboBox.SelectedItem = ComPort
-        ' Choosing a port connects; showing the saved one at start does not.
-        AddHandler PortToolStripComboBox.SelectedIndexChanged, AddressOf PortChosen
+        ' Choosing a port from the list connects, the saved one again too; showing it at start does
+        ' not.
+        AddHandler PortToolStripComboBox.DropDownClosed, AddressOf PortChosen
         Linguister()
     End Sub
 
@@ -103,6 +104,7 @@ Public Class FrmMain
 
 #Region "通讯"
     Private Sub PortChosen(ByVal sender As Object, ByVal e As System.EventArgs)
+        If PortToolStripComboBox.SelectedIndex < 0 Then Exit Sub
         If Connect(PortToolStripComboBox.Text) AndAlso MsgBox(Info(info_Text.通讯已连接是否读取配置), MsgBoxStyle.YesNo + MsgBoxStyle.Question, Info(info_Text.提示)) = MsgBoxResult.Yes Then
             ReadFromModule()
         End If
