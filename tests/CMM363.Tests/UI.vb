@@ -94,4 +94,15 @@ Module UI
             Clock.Dispose()
         End Try
     End Sub
+
+    ''' <summary>
+    ''' Lets the UI thread work until Done holds, for at most ten seconds.
+    ''' </summary>
+    Public Sub WaitFor(ByVal Done As Func(Of Boolean))
+        Dim Until_ As Date = Now.AddSeconds(10)
+        Do Until Done() OrElse Now > Until_
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
 End Module
