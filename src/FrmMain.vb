@@ -241,4 +241,43 @@ Public Class FrmMain
         If Key IsNot Nothing Then TreeView1.SelectedNode = TreeView1.Nodes.Find(Key, True)(0)
     End Sub
 #End Region
+
+#Region "打印"
+    Private Sub PrintToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
+        Prepare()
+    End Sub
+
+    Private Sub PrintLabelToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrintLabelToolStripMenuItem.Click
+        ReadPrintConfig()
+        If PrinterPara.打印机名称 = "" Then
+            MsgBox(Info(info_Text.请选择打印机), MsgBoxStyle.Exclamation, Info(info_Text.提示))
+            Exit Sub
+        End If
+        PrintLabel(InputBox("ID", PrintLabelToolStripMenuItem.Text, BarCode))
+    End Sub
+
+    ''' <summary>
+    ''' Prints the label of an ID: its QR code at the error-correction level 纠错率 (0-3: L, M, Q, H)
+    ''' and the ID as text, 打印张数 copies on the printer and paper of the print settings. An empty
+    ''' ID prints nothing.
+    ''' </summary>
+    Friend Sub PrintLabel(ByVal ID As String)
+        If Trim(ID) = "" Then Exit Sub
+        BarCode = Trim(ID)
+        Try
+            Using Data As QRCoder.QRCodeData = New QRCoder.QRCodeGenerator().CreateQrCode(BarCode, CType(Val(PrinterPara.纠错率), QRCoder.QRCodeGenerator.ECCLevel)),
+                  Image As Bitmap = New QRCoder.QRCode(Data).GetGraphic(10),
+                  Label As New Printing.PrintDocument()
+                Label.PrinterSettings.PrinterName = PrinterPara.打印机名称
+                Label.PrinterSettings.Copies = PrinterPara.打印张数
+                Label.DefaultPageSettings.PaperSize = New Printing.PaperSize("Label", PrinterPara.纸张宽度, PrinterPara.纸张高度)
+                Label.DefaultPageSettings.Margins = New Printing.Margins(0, 0, 0, 0)
+                AddHandler Label.PrintPage, Sub(Sender As Object, Page As Printing.PrintPageEventArgs) PrinterBarCode(Image, BarCode, Page)
+                Label.Print()
+            End Using
+        Catch ex As Exception
+            MsgBox(Info(info_Text.打印发生错误), MsgBoxStyle.Exclamation, Info(info_Text.提示))
+        End Try
+    End Sub
+#End Region
 End Class

@@ -9,7 +9,65 @@ Module PrintConfig
     Private PageNum As Integer
     Private PrintPreviewDialog1 As New PrintPreviewDialog()
 
+    ''' <summary>
+    ''' The entries of each block (ContrConfig.BigConfigList order) that are enable flags.
+    ''' </summary>
+    Private EnableEntries()() As Integer = {New Integer() {}, New Integer() {0}, New Integer() {0, 1}, New Integer() {},
+                                            New Integer() {6}, New Integer() {3, 6, 10, 14, 18, 22, 26, 30, 34, 43, 47},
+                                            New Integer() {3, 9}, New Integer() {3, 6, 9, 13, 40, 43, 46, 50}}
+
+    ''' <summary>
+    ''' Writes the listing of the current configuration to PrintConfigTemp.hgm beside the program,
+    ''' which pd_BeginPrint reads: the model name, then each block's name and each entry's register
+    ''' address and value. Then shows it in the preview, from which it can be printed.
+    ''' </summary>
     Public Sub Prepare()
+        Try
+            ModName = ContrConfig.Name
+            Using writer As New StreamWriter(Application.StartupPath & "\" & "PrintConfigTemp.hgm")
+                writer.WriteLine(ContrConfig.Name)
+                For Block As Integer = 0 To ContrConfig.BigConfigList.Count - 1
+                    writer.WriteLine("[" & ContrConfig.BigConfigList(Block).Name & "]")
+                    For Entry As Integer = 0 To ContrConfig.BigConfigList(Block).ConfigList.Count - 1
+                        With ContrConfig.BigConfigList(Block).ConfigList(Entry)
+                            If EnableEntries(Block).Contains(Entry) Then
+                                writer.WriteLine(.Address & "    " & GetEnable(.IndataValue))
+                            Else
+                                writer.WriteLine(.Address & "    " & .IndataValue)
+                            End If
+                        End With
+                    Next
+                Next
+            End Using
+            printFont = New Font("宋体", 9)
+            Dim pd As New PrintDocument()
+            AddHandler pd.BeginPrint, AddressOf pd_BeginPrint
+            AddHandler pd.PrintPage, AddressOf pd_PrintPage
+            AddHandler pd.EndPrint, AddressOf pd_EndPrint
+            PrintPreviewDialog1.Document = pd
+            For Each Bar As ToolBar In PrintPreviewDialog1.Controls.OfType(Of ToolBar)()
+                RemoveHandler Bar.ButtonClick, AddressOf Preview_ButtonClick
+                AddHandler Bar.ButtonClick, AddressOf Preview_ButtonClick
+            Next
+            PrintPreviewDialog1.ShowDialog()
+        Catch ex As Exception
+            MsgBox(Info(info_Text.打印发生错误), MsgBoxStyle.Exclamation, Info(info_Text.提示))
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Mono's preview leaves its print button (Tag 0 on its ToolBar) without action, so the listing
+    ''' is printed from here; the .NET preview has no ToolBar and prints by itself.
+    ''' </summary>
+    Private Sub Preview_ButtonClick(ByVal sender As Object, ByVal e As ToolBarButtonClickEventArgs)
+        If Not Equals(e.Button.Tag, 0) Then Exit Sub
+        Try
+            ' The preview left its own controller on the document.
+            PrintPreviewDialog1.Document.PrintController = New StandardPrintController()
+            PrintPreviewDialog1.Document.Print()
+        Catch ex As Exception
+            MsgBox(Info(info_Text.打印发生错误), MsgBoxStyle.Exclamation, Info(info_Text.提示))
+        End Try
     End Sub
 
     ''' <summary>
