@@ -18,13 +18,19 @@ Public Class ConnectionTests
     End Sub
 
     <Fact>
-    Public Sub NoControllerFailsTheLinkAndAnotherModuleAsksForTheRightModel()
+    Public Sub NoControllerFailsLinkReadAndWriteAndAnotherModuleAsksForTheRightModel()
         Run(Sub()
                 Dim Main As FrmMain = MainForm()
                 Environment.SetEnvironmentVariable("CMM363_REGISTERS", IO.Path.Combine(IO.Path.GetTempPath(), "no-controller", "registers.txt"))
                 Assert.False(Main.Connect("USB"))
                 Assert.Equal(Info(info_Text.通讯失败), Main.Label2.Text.Trim())
                 Assert.Equal({Info(info_Text.读取数据失败)}, Answering(DialogResult.OK, Sub() Assert.False(Main.ReadFromModule())))
+                Dim Offers As Integer = 0
+                OnDialog(Of Frm_Rewrite)(Sub(Rewrite)
+                                             Offers += 1
+                                             If Offers = 1 Then Rewrite.OK_Button.PerformClick() Else Rewrite.Cancel_Button.PerformClick()
+                                         End Sub, AddressOf Main.WriteToModule)
+                Assert.Equal(2, Offers)
                 UseController("0 22616")
                 Assert.Equal({Info(info_Text.请选择正确的模块型号)}, Answering(DialogResult.OK, Sub() Assert.False(Main.Connect("USB"))))
             End Sub)

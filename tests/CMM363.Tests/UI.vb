@@ -77,15 +77,13 @@ Module UI
     End Function
 
     ''' <summary>
-    ''' Runs Job and, once a dialog of type TDialog shows, lets Answer work it as a user would.
+    ''' Runs Job and, each time a dialog of type TDialog shows, lets Answer work it as a user would.
     ''' </summary>
     Public Sub OnDialog(Of TDialog As Form)(ByVal Answer As Action(Of TDialog), ByVal Job As Action)
         Dim Clock As New Timer With {.Interval = 50}
         AddHandler Clock.Tick, Sub()
                                    Dim Dialog As TDialog = Application.OpenForms.OfType(Of TDialog)().FirstOrDefault(Function(F) F.Visible)
-                                   If Dialog Is Nothing Then Exit Sub
-                                   Clock.Stop()
-                                   Answer(Dialog)
+                                   If Dialog IsNot Nothing Then Answer(Dialog)
                                End Sub
         Clock.Start()
         Try
