@@ -50,7 +50,7 @@ Public Class Frm_Monitor_SG363_2G
         If Not Stopped Then ComTimer.Start()
     End Sub
 
-    Friend Sub ShowData(ByVal Read As Boolean)
+    Private Sub ShowData(ByVal Read As Boolean)
         ListBox1.Items.Clear()
         If Not Read Then
             For Each Value As Label In {lblVolt, lblFreq, lblCurrent, lblPower, lblBattery, lblSensor1, lblSensor2, lblRunTime}

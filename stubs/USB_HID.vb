@@ -21,13 +21,14 @@ Public Class USB_HID
     Private Shared Function Attach() As Boolean
         Dim Path As String = FilePath()
         If Not IO.File.Exists(Path) Then Return False
-        If Path <> LoadedFrom OrElse IO.File.GetLastWriteTimeUtc(Path) <> Loaded Then
+        Dim Stamp As Date = IO.File.GetLastWriteTimeUtc(Path)
+        If Path <> LoadedFrom OrElse Stamp <> Loaded Then
             Registers.Clear()
             For Each Line As String In IO.File.ReadAllLines(Path)
                 Dim Parts() As String = Line.Split(New Char() {" "c, ControlChars.Tab}, StringSplitOptions.RemoveEmptyEntries)
                 If Parts.Length >= 2 Then Registers(CInt(Parts(0))) = CUShort(Parts(1))
             Next
-            Loaded = IO.File.GetLastWriteTimeUtc(Path)
+            Loaded = Stamp
             LoadedFrom = Path
         End If
         Return True
