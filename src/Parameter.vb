@@ -153,7 +153,7 @@ Module Parameter
                                                         "Two input anticoincidence!", "Application is running ", "Do you make sure to exit the ",
                                                         "The password err or no power to operate!",
                                                         "Save completely!", "Save failure", "Save", "This operation will create new file. Are you sure to do like this?",
-                                                        "Print completely!", "Print fail!", "Read eventlog completely.", "Read eventlog Fail!", "Clear eventlog failed!",
+                                                        "Print fail!", "Print completely!", "Read eventlog completely.", "Read eventlog Fail!", "Clear eventlog failed!",
                                                         "Clear eventlog completely!", "Nothing to save!", "Save eventlog completely!",
                                                         "Communication has been connected." & vbCrLf & "Read the configuration or not?" _
                                                         , "The GB document doesn't exist,please contact the manufacturer!",

@@ -67,4 +67,19 @@ Public Class PrintTests
                 Assert.Equal({Info(info_Text.请选择打印机)}, Answering(DialogResult.OK, AddressOf Main.PrintLabelToolStripMenuItem.PerformClick))
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub LabelOnAMissingPrinterSaysPrintFailInEnglish()
+        Run(Sub()
+                Dim Main As FrmMain = MainForm()
+                Main.SetLanguage(Define.Language.英文)
+                Try
+                    ReadPrintConfig()
+                    PrinterPara.打印机名称 = "NoSuchPrinter"
+                    Assert.Equal({"Print fail!"}, Answering(DialogResult.OK, Sub() Main.PrintLabel("ABC123")))
+                Finally
+                    Main.SetLanguage(Define.Language.简体中文)
+                End Try
+            End Sub)
+    End Sub
 End Class
