@@ -107,7 +107,7 @@ Public Class BigConfig
 
                 ' Cancel is only checked on entries that need writing.
                 If Not CancelFlag Then
-                    If Not ReadWriteData(0, 6, Me.ConfigList(Index).Address, Me.ConfigList(Index).IndataValue, 0) Then
+                    If Not ReadWriteData(ModAddr, 6, Me.ConfigList(Index).Address, Me.ConfigList(Index).IndataValue, 0) Then
 
                         If MsgBox(Info(info_Text.写入数据失败), MsgBoxStyle.RetryCancel + MsgBoxStyle.Question + MsgBoxStyle.Critical) = MsgBoxResult.Retry Then
                             ' Step back so Next retries the same entry.

@@ -337,7 +337,7 @@ L1:
                 If DL > 1 Then
                     ' InData grows to hold this chunk. Words are big-endian, high byte first. For
                     ' example, DL = 20 at PyAddr 120 fills InData(120) to InData(129).
-                    ReDim Preserve InData(DL / 2 - 1 + PyAddr)
+                    ReDim Preserve InData((DL + 1) \ 2 - 1 + PyAddr)
                     If RData(ByteNum - 2) = CRCL And RData(ByteNum - 1) = CRCH Then
                         For i = 0 To DL - 1 Step 2
                             InData(i / 2 + PyAddr) = RData(i + Consult)
@@ -518,6 +518,7 @@ L6:
         Catch ex As Exception
             Com.DropDownWidth = MaxWidth
         End Try
+        g.Dispose()
     End Sub
     ''' <summary>
     ''' 1500 gives "1d 1h " with a trailing space. A negative input gives an empty string.
@@ -754,12 +755,12 @@ L6:
         Return monitorValue
     End Function
     Public Function GetTempValue(TempValue As UInt16, Optional Flag As Byte = 0) As String
-        If Flag = 1 Then Return GetMonitorValue(TempValue) & "°C"
+        If Flag = 1 Then Return IIf(GetMonitorValue(TempValue) = "++++" Or GetMonitorValue(TempValue) = "####", GetMonitorValue(TempValue), Cint16(TempValue)) & "°C"
         If GetMonitorValue(TempValue) = "++++" Or GetMonitorValue(TempValue) = "####" Then
             Return GetMonitorValue(TempValue) & "°C" & " , " & GetMonitorValue(TempValue) & "°F"
         End If
-        ' Fahrenheit is computed from the signed value. For example, 100 gives "100°C , 212°F".
-        Return GetMonitorValue(TempValue) & "°C" & " , " & Format(32 + Cint16(TempValue) * 1.8, "###") & "°F"
+        ' Both scales show the signed value. For example, 100 gives "100°C , 212°F".
+        Return Cint16(TempValue) & "°C" & " , " & Format(32 + Cint16(TempValue) * 1.8, "###") & "°F"
     End Function
     Public Function GetPressValue(PressValue As UInt16, Optional Flag As Byte = 0) As String
         If Flag = 1 Then Return GetMonitorValue(PressValue) & "kPa"

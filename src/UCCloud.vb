@@ -41,6 +41,7 @@ Public Class UCCloud
         ' Menu items store their tags as strings, but this default is an Integer, so readers of
         ' Tag must convert it.
         cboContrType.Tag = 6000
+        SetModuleType()
 
     End Sub
     Private Sub UCCloud_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

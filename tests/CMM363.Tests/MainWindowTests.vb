@@ -27,6 +27,11 @@ Public Class MainWindowTests
                 Assert.Equal(1234, CInt(ContrConfig.BigConfigList(6).ConfigList(1).IndataValue))
                 ChooseNode(Main, "负载")
                 Assert.Equal(1234L, CType(Define.fr, Frm_Load_SG636_2G).EditConfig_2.CValue)
+                ChooseNode(Main, "模块设置")
+                CType(Define.fr, Frm_Module_SG363_2G).ComboBox1.SelectedIndex = 3
+                ChooseNode(Main, "负载")
+                ChooseNode(Main, "模块设置")
+                Assert.Equal(3, CType(Define.fr, Frm_Module_SG363_2G).ComboBox1.SelectedIndex)
             End Sub)
     End Sub
 

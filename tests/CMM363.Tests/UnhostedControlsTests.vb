@@ -9,6 +9,7 @@ Public Class UnhostedControlsTests
                     Dim Row As New UCCloud()
                     Host.Controls.Add(Row)
                     Host.Show()
+                    Assert.Equal({"HGM6110", "1"}, {Row.cboContrType.Text, CStr(Row.ModuleType)})
                     Row.HGM9530ToolStripMenuItem.PerformClick()
                     Assert.Equal({"HGM9530", "2"}, {Row.cboContrType.Text, CStr(Row.ModuleType)})
                     Row.其他ToolStripMenuItem.PerformClick()
