@@ -391,9 +391,9 @@ Public Class Frm_Sensor1_SG636_2G
         Dim CfgInMax_HZ As UInt16
         ' The stored value must fit in UInt16 (0–65535), or this assignment throws.
         CfgInMax_HZ = ContrConfig.BigConfigList(5).ConfigList(2).IndataValue
-        ' Integer division truncates before formatting, so the Hz part always ends in .0. For
-        ' example, CValue 50 with a stored 600 gives 50*600\100\10 = 30, shown as "50%(30.0Hz)".
-        EditConfig_12.CView = EditConfig_12.CValue & "%(" & Format(EditConfig_12.CValue * CfgInMax_HZ \ 100 \ 10, "0.0") & "Hz)"
+        ' The stored value is in tenths of Hz. For example, CValue 51 with a stored 600 gives
+        ' 51*600/100/10 = 30.6, shown as "51%(30.6Hz)".
+        EditConfig_12.CView = EditConfig_12.CValue & "%(" & Format(EditConfig_12.CValue * CfgInMax_HZ / 100 / 10, "0.0") & "Hz)"
     End Sub
 
     Private Sub EditConfig_12_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditConfig_12.Load

@@ -123,7 +123,7 @@ Public Class MACAddr
     End Sub
 
     Private Sub txtMAC6_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMAC6.KeyUp, txtMAC5.KeyUp, txtMAC4.KeyUp, txtMAC3.KeyUp, txtMAC2.KeyUp, txtMAC1.KeyUp
-        If e.KeyValue = 67 Then Exit Sub
+        If e.KeyValue = 67 And e.Control Then Exit Sub
         ' Moves on only when the field holds two characters and the key was not Backspace.
         If Len(sender.text) >= 2 And e.KeyValue <> 8 Then
             Select Case e.KeyValue

@@ -109,7 +109,7 @@ Module Mod_Define
             .fontName = My.Settings.fontName
             .fontSize = My.Settings.fontSize
             .fontBolid = My.Settings.fontBolid
-            .fontU = New Font(.fontName, .fontSize, FontStyle.Bold)
+            .fontU = New Font(.fontName, .fontSize, If(.fontBolid, FontStyle.Bold, FontStyle.Regular))
 
         End With
     End Sub

@@ -114,12 +114,14 @@ Module PrintConfig
 
         PageNum = PageNum + 1
 
-        ev.Graphics.DrawString(ModName & " Config", New Font("Arial", 14), Brushes.Black, _
-                                   left, 10, New StringFormat())
+        Using TitleFont As New Font("Arial", 14), PageFont As New Font("Arial", 10)
+            ev.Graphics.DrawString(ModName & " Config", TitleFont, Brushes.Black, _
+                                       left, 10, New StringFormat())
 
 
-        ev.Graphics.DrawString("Page:" & PageNum, New Font("Arial", 10), Brushes.Black, _
-                       ev.MarginBounds.Width - 50, 30, New StringFormat())
+            ev.Graphics.DrawString("Page:" & PageNum, PageFont, Brushes.Black, _
+                           ev.MarginBounds.Width - 50, 30, New StringFormat())
+        End Using
 
 
         While count < PageLine
