@@ -14,13 +14,13 @@ Public Class Frm_Load_SG636_2G
         End If
     End Sub
 
-    Private Sub Frm_Gen_Voltage_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_Load_SG636_2G_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' On close the values are saved, except when the flag is 更换型号.
         If Define.ReadWriteFlag = Define._ReadWriteFlag.更换型号 Then Exit Sub
         Call WriteValue()
     End Sub
 
-    Private Sub Frm_Gen_Voltage_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Frm_Load_SG636_2G_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Define.LanguageSoft = Define.Language.简体中文 Then
             ComboBox3.Items.AddRange(CMM363.Para_SG363_2G.Cur_Action_C)
             ComboBox1.Items.AddRange(CMM363.Para_SG363_2G.DelayType_C)
@@ -36,58 +36,58 @@ Public Class Frm_Load_SG636_2G
     End Sub
     Private Sub ReadValue()
         Try
-            Dim BC_Tmp As BigConfig
+            Dim LoadConfig As BigConfig
             ' Group 6 of the shared configuration belongs to this page. ReadValue and WriteValue
             ' must map the same slots.
-            BC_Tmp = Define.ContrConfig.BigConfigList(6)
-            EditConfig_1.CValue = BC_Tmp.ConfigList(0).IndataValue '电流互感器变比
-            EditConfig_2.CValue = BC_Tmp.ConfigList(1).IndataValue '额定电流
-            EditConfig_3.CValue = BC_Tmp.ConfigList(2).IndataValue '额定功率
+            LoadConfig = Define.ContrConfig.BigConfigList(6)
+            EditConfig_1.CValue = LoadConfig.ConfigList(0).IndataValue '电流互感器变比
+            EditConfig_2.CValue = LoadConfig.ConfigList(1).IndataValue '额定电流
+            EditConfig_3.CValue = LoadConfig.ConfigList(2).IndataValue '额定功率
             ' Only a stored 1 checks the box; any other value unchecks it.
-            CheckBox2.Checked = IIf(BC_Tmp.ConfigList(3).IndataValue = 1, True, False) '过流保护
-            EditConfig_6.CValue = BC_Tmp.ConfigList(4).IndataValue '过载电流
+            CheckBox2.Checked = IIf(LoadConfig.ConfigList(3).IndataValue = 1, True, False) '过流保护
+            EditConfig_6.CValue = LoadConfig.ConfigList(4).IndataValue '过载电流
             ' A stored index outside the combo's items throws. The catch then skips every field
             ' after it, so those keep their previous values.
-            ComboBox3.SelectedIndex = BC_Tmp.ConfigList(5).IndataValue '过流保护动作
-            ComboBox1.SelectedIndex = BC_Tmp.ConfigList(6).IndataValue '过流类型
-            EditConfig_4.CValue = BC_Tmp.ConfigList(7).IndataValue '延时值
-            EditConfig_5.CValue = BC_Tmp.ConfigList(8).IndataValue '延时倍率
+            ComboBox3.SelectedIndex = LoadConfig.ConfigList(5).IndataValue '过流保护动作
+            ComboBox1.SelectedIndex = LoadConfig.ConfigList(6).IndataValue '过流类型
+            EditConfig_4.CValue = LoadConfig.ConfigList(7).IndataValue '延时值
+            EditConfig_5.CValue = LoadConfig.ConfigList(8).IndataValue '延时倍率
 
-            CheckBox1.Checked = IIf(BC_Tmp.ConfigList(9).IndataValue = 1, True, False) '过功率保护
+            CheckBox1.Checked = IIf(LoadConfig.ConfigList(9).IndataValue = 1, True, False) '过功率保护
             ' Slot 13 holds the over-power action, out of order after the over-current slots.
             ' Slots 10 to 12 hold threshold, return value and delay. WriteValue must use the same
             ' pairing.
-            ComboBox2.SelectedIndex = BC_Tmp.ConfigList(13).IndataValue '过功率动作
-            EditConfig_9.CValue = BC_Tmp.ConfigList(10).IndataValue '阈值
-            EditConfig_8.CValue = BC_Tmp.ConfigList(11).IndataValue '返回值
-            EditConfig_7.CValue = BC_Tmp.ConfigList(12).IndataValue '延时值
-            BC_Tmp = Nothing
+            ComboBox2.SelectedIndex = LoadConfig.ConfigList(13).IndataValue '过功率动作
+            EditConfig_9.CValue = LoadConfig.ConfigList(10).IndataValue '阈值
+            EditConfig_8.CValue = LoadConfig.ConfigList(11).IndataValue '返回值
+            EditConfig_7.CValue = LoadConfig.ConfigList(12).IndataValue '延时值
+            LoadConfig = Nothing
         Catch ex As Exception
             MsgBox(ex.Message & vbCr & "Error:" & Me.Name & ".ReadValue", MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub WriteValue()
         Try
-            Dim BC_Tmp As BigConfig
-            BC_Tmp = Define.ContrConfig.BigConfigList(6)
-            BC_Tmp.ConfigList(0).IndataValue = EditConfig_1.CValue  '电流互感器变比
-            BC_Tmp.ConfigList(1).IndataValue = EditConfig_2.CValue '额定电流
-            BC_Tmp.ConfigList(2).IndataValue = EditConfig_3.CValue '额定功率
-            BC_Tmp.ConfigList(3).IndataValue = IIf(CheckBox2.Checked = True, 1, 0) '过流保护
-            BC_Tmp.ConfigList(4).IndataValue = EditConfig_6.CValue '过载电流
+            Dim LoadConfig As BigConfig
+            LoadConfig = Define.ContrConfig.BigConfigList(6)
+            LoadConfig.ConfigList(0).IndataValue = EditConfig_1.CValue  '电流互感器变比
+            LoadConfig.ConfigList(1).IndataValue = EditConfig_2.CValue '额定电流
+            LoadConfig.ConfigList(2).IndataValue = EditConfig_3.CValue '额定功率
+            LoadConfig.ConfigList(3).IndataValue = IIf(CheckBox2.Checked = True, 1, 0) '过流保护
+            LoadConfig.ConfigList(4).IndataValue = EditConfig_6.CValue '过载电流
             ' With no selection, -1 is written back.
-            BC_Tmp.ConfigList(5).IndataValue = ComboBox3.SelectedIndex '过流保护动作
-            BC_Tmp.ConfigList(6).IndataValue = ComboBox1.SelectedIndex '过流类型
-            BC_Tmp.ConfigList(7).IndataValue = EditConfig_4.CValue '延时值
-            BC_Tmp.ConfigList(8).IndataValue = EditConfig_5.CValue '延时倍率
+            LoadConfig.ConfigList(5).IndataValue = ComboBox3.SelectedIndex '过流保护动作
+            LoadConfig.ConfigList(6).IndataValue = ComboBox1.SelectedIndex '过流类型
+            LoadConfig.ConfigList(7).IndataValue = EditConfig_4.CValue '延时值
+            LoadConfig.ConfigList(8).IndataValue = EditConfig_5.CValue '延时倍率
 
-            BC_Tmp.ConfigList(9).IndataValue = IIf(CheckBox1.Checked = True, 1, 0) '功率过载保护
-            BC_Tmp.ConfigList(13).IndataValue = ComboBox2.SelectedIndex '过功率动作
-            BC_Tmp.ConfigList(10).IndataValue = EditConfig_9.CValue '阈值
-            BC_Tmp.ConfigList(11).IndataValue = EditConfig_8.CValue '返回值
-            BC_Tmp.ConfigList(12).IndataValue = EditConfig_7.CValue '延时值
+            LoadConfig.ConfigList(9).IndataValue = IIf(CheckBox1.Checked = True, 1, 0) '功率过载保护
+            LoadConfig.ConfigList(13).IndataValue = ComboBox2.SelectedIndex '过功率动作
+            LoadConfig.ConfigList(10).IndataValue = EditConfig_9.CValue '阈值
+            LoadConfig.ConfigList(11).IndataValue = EditConfig_8.CValue '返回值
+            LoadConfig.ConfigList(12).IndataValue = EditConfig_7.CValue '延时值
 
-            BC_Tmp = Nothing
+            LoadConfig = Nothing
         Catch ex As Exception
             MsgBox(ex.Message & vbCr & "Error:" & Me.Name & ".WriteValue", MsgBoxStyle.Critical)
         End Try

@@ -10,12 +10,12 @@ Public Class Frm_Module_SG363_2G
             End Select
         End If
     End Sub
-    Private Sub Frm_Cloud_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_Module_SG363_2G_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' Closing during a model change skips writing the values back.
         If ReadWriteFlag = _ReadWriteFlag.更换型号 Then Exit Sub
         WriteValue()
     End Sub
-    Private Sub Frm_Cloud_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Frm_Module_SG363_2G_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Linguister()
         If LanguageSoft = Language.简体中文 Then
             ' The items must exist before ReadValue sets SelectedIndex. Otherwise a stored index
@@ -103,7 +103,7 @@ Public Class Frm_Module_SG363_2G
     Private Sub lblID_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
-    Private Sub Frm_Cloud_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub Frm_Module_SG363_2G_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         If Me.Visible Then
 
             Select Case ReadWriteFlag

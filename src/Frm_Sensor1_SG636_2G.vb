@@ -163,40 +163,40 @@ Public Class Frm_Sensor1_SG636_2G
     End Sub
 
     Private Sub ReadValue()
-        Dim strContrConfig As BigConfig = ContrConfig.BigConfigList(7)
+        Dim SensorConfig As BigConfig = ContrConfig.BigConfigList(7)
         ' Set the sensor type before the curve and input port. Its change handler refills
         ' ComboBox2 and resets both to defaults, so setting it later would overwrite the stored
         ' values.
-        ComboBox1.SelectedIndex = strContrConfig.ConfigList(0).IndataValue
-        ComboBox2.SelectedIndex = strContrConfig.ConfigList(1).IndataValue
-        ComboBox3.SelectedIndex = strContrConfig.ConfigList(2).IndataValue
-        EditConfig_12.CValue = strContrConfig.ConfigList(33).IndataValue
+        ComboBox1.SelectedIndex = SensorConfig.ConfigList(0).IndataValue
+        ComboBox2.SelectedIndex = SensorConfig.ConfigList(1).IndataValue
+        ComboBox3.SelectedIndex = SensorConfig.ConfigList(2).IndataValue
+        EditConfig_12.CValue = SensorConfig.ConfigList(33).IndataValue
         ' Setting this runs the port check in ComboBox6_SelectedIndexChanged, which can show a
         ' message and revert the index.
-        ComboBox6.SelectedIndex = strContrConfig.ConfigList(36).IndataValue
-        ComboBox4.SelectedIndex = strContrConfig.ConfigList(34).IndataValue
-        EditConfig_5.CValue = strContrConfig.ConfigList(35).IndataValue
+        ComboBox6.SelectedIndex = SensorConfig.ConfigList(36).IndataValue
+        ComboBox4.SelectedIndex = SensorConfig.ConfigList(34).IndataValue
+        EditConfig_5.CValue = SensorConfig.ConfigList(35).IndataValue
 
         ' Only a stored 1 checks the box. Setting Checked also enables or disables the matching
         ' threshold panel through its CheckedChanged handler.
-        CheckBox4.Checked = IIf(strContrConfig.ConfigList(3).IndataValue = 1, True, False)
-        EditConfig_1.CValue = strContrConfig.ConfigList(4).IndataValue
-        EditConfig_2.CValue = strContrConfig.ConfigList(5).IndataValue
+        CheckBox4.Checked = IIf(SensorConfig.ConfigList(3).IndataValue = 1, True, False)
+        EditConfig_1.CValue = SensorConfig.ConfigList(4).IndataValue
+        EditConfig_2.CValue = SensorConfig.ConfigList(5).IndataValue
 
-        CheckBox2.Checked = IIf(strContrConfig.ConfigList(6).IndataValue = 1, True, False)
-        EditConfig_4.CValue = strContrConfig.ConfigList(7).IndataValue
-        EditConfig_3.CValue = strContrConfig.ConfigList(8).IndataValue
+        CheckBox2.Checked = IIf(SensorConfig.ConfigList(6).IndataValue = 1, True, False)
+        EditConfig_4.CValue = SensorConfig.ConfigList(7).IndataValue
+        EditConfig_3.CValue = SensorConfig.ConfigList(8).IndataValue
 
-        CheckBox3.Checked = IIf(strContrConfig.ConfigList(9).IndataValue = 1, True, False)
-        EditConfig_7.CValue = strContrConfig.ConfigList(10).IndataValue
-        EditConfig_8.CValue = strContrConfig.ConfigList(11).IndataValue
-        EditConfig_6.CValue = strContrConfig.ConfigList(12).IndataValue
+        CheckBox3.Checked = IIf(SensorConfig.ConfigList(9).IndataValue = 1, True, False)
+        EditConfig_7.CValue = SensorConfig.ConfigList(10).IndataValue
+        EditConfig_8.CValue = SensorConfig.ConfigList(11).IndataValue
+        EditConfig_6.CValue = SensorConfig.ConfigList(12).IndataValue
 
-        CheckBox1.Checked = IIf(strContrConfig.ConfigList(13).IndataValue = 1, True, False)
-        EditConfig_11.CValue = strContrConfig.ConfigList(14).IndataValue
-        EditConfig_9.CValue = strContrConfig.ConfigList(15).IndataValue
-        EditConfig_10.CValue = strContrConfig.ConfigList(16).IndataValue
-        strContrConfig = Nothing
+        CheckBox1.Checked = IIf(SensorConfig.ConfigList(13).IndataValue = 1, True, False)
+        EditConfig_11.CValue = SensorConfig.ConfigList(14).IndataValue
+        EditConfig_9.CValue = SensorConfig.ConfigList(15).IndataValue
+        EditConfig_10.CValue = SensorConfig.ConfigList(16).IndataValue
+        SensorConfig = Nothing
 
         ' The stored duration must lie within NumericUpDown1's limits of 1–1000, or setting Value
         ' throws.
@@ -209,35 +209,35 @@ Public Class Frm_Sensor1_SG636_2G
     ''' </summary>
     Private Sub WriteValue()
         Try
-            Dim strContrConfig As BigConfig = ContrConfig.BigConfigList(7)
+            Dim SensorConfig As BigConfig = ContrConfig.BigConfigList(7)
             ' An empty selection is written as -1.
-            strContrConfig.ConfigList(0).IndataValue = ComboBox1.SelectedIndex
-            strContrConfig.ConfigList(1).IndataValue = ComboBox2.SelectedIndex
-            strContrConfig.ConfigList(2).IndataValue = ComboBox3.SelectedIndex
-            strContrConfig.ConfigList(33).IndataValue = EditConfig_12.CValue
-            strContrConfig.ConfigList(36).IndataValue = ComboBox6.SelectedIndex
-            strContrConfig.ConfigList(34).IndataValue = ComboBox4.SelectedIndex
-            strContrConfig.ConfigList(35).IndataValue = EditConfig_5.CValue
+            SensorConfig.ConfigList(0).IndataValue = ComboBox1.SelectedIndex
+            SensorConfig.ConfigList(1).IndataValue = ComboBox2.SelectedIndex
+            SensorConfig.ConfigList(2).IndataValue = ComboBox3.SelectedIndex
+            SensorConfig.ConfigList(33).IndataValue = EditConfig_12.CValue
+            SensorConfig.ConfigList(36).IndataValue = ComboBox6.SelectedIndex
+            SensorConfig.ConfigList(34).IndataValue = ComboBox4.SelectedIndex
+            SensorConfig.ConfigList(35).IndataValue = EditConfig_5.CValue
 
             ' Checkboxes are stored as 1 or 0 to match the = 1 test in ReadValue.
-            strContrConfig.ConfigList(3).IndataValue = IIf(CheckBox4.Checked, 1, 0)
-            strContrConfig.ConfigList(4).IndataValue = EditConfig_1.CValue
-            strContrConfig.ConfigList(5).IndataValue = EditConfig_2.CValue
+            SensorConfig.ConfigList(3).IndataValue = IIf(CheckBox4.Checked, 1, 0)
+            SensorConfig.ConfigList(4).IndataValue = EditConfig_1.CValue
+            SensorConfig.ConfigList(5).IndataValue = EditConfig_2.CValue
 
-            strContrConfig.ConfigList(6).IndataValue = IIf(CheckBox2.Checked, 1, 0)
-            strContrConfig.ConfigList(7).IndataValue = EditConfig_4.CValue
-            strContrConfig.ConfigList(8).IndataValue = EditConfig_3.CValue
+            SensorConfig.ConfigList(6).IndataValue = IIf(CheckBox2.Checked, 1, 0)
+            SensorConfig.ConfigList(7).IndataValue = EditConfig_4.CValue
+            SensorConfig.ConfigList(8).IndataValue = EditConfig_3.CValue
 
-            strContrConfig.ConfigList(9).IndataValue = IIf(CheckBox3.Checked, 1, 0)
-            strContrConfig.ConfigList(10).IndataValue = EditConfig_7.CValue
-            strContrConfig.ConfigList(11).IndataValue = EditConfig_8.CValue
-            strContrConfig.ConfigList(12).IndataValue = EditConfig_6.CValue
+            SensorConfig.ConfigList(9).IndataValue = IIf(CheckBox3.Checked, 1, 0)
+            SensorConfig.ConfigList(10).IndataValue = EditConfig_7.CValue
+            SensorConfig.ConfigList(11).IndataValue = EditConfig_8.CValue
+            SensorConfig.ConfigList(12).IndataValue = EditConfig_6.CValue
 
-            strContrConfig.ConfigList(13).IndataValue = IIf(CheckBox1.Checked, 1, 0)
-            strContrConfig.ConfigList(14).IndataValue = EditConfig_11.CValue
-            strContrConfig.ConfigList(15).IndataValue = EditConfig_9.CValue
-            strContrConfig.ConfigList(16).IndataValue = EditConfig_10.CValue
-            strContrConfig = Nothing
+            SensorConfig.ConfigList(13).IndataValue = IIf(CheckBox1.Checked, 1, 0)
+            SensorConfig.ConfigList(14).IndataValue = EditConfig_11.CValue
+            SensorConfig.ConfigList(15).IndataValue = EditConfig_9.CValue
+            SensorConfig.ConfigList(16).IndataValue = EditConfig_10.CValue
+            SensorConfig = Nothing
 
             ContrConfig.BigConfigList(4).ConfigList(9).IndataValue = NumericUpDown1.Value
 

@@ -10,12 +10,12 @@ Public Class Frm_Sensor2_SG636_2G
                 WriteValue()
         End Select
     End Sub
-    Private Sub Frm_Sensor1_SG636_2G_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub Frm_Sensor2_SG636_2G_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         ' With the flag at 更换型号, closing skips the write-back, so edits on this page are dropped.
         If ReadWriteFlag = _ReadWriteFlag.更换型号 Then Exit Sub
         WriteValue()
     End Sub
-    Private Sub Frm_Sensor1_SG636_2G_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Frm_Sensor2_SG636_2G_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '----------传感器类型-------------
 
         If Define.LanguageSoft = Language.简体中文 Then
@@ -189,48 +189,48 @@ Public Class Frm_Sensor2_SG636_2G
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub ReadValue()
-        Dim BigConfig1 As BigConfig
+        Dim SensorConfig As BigConfig
         '-------------配置可编程传感器2的子参数---------------
 
 
-        BigConfig1 = ContrConfig.BigConfigList(7)
+        SensorConfig = ContrConfig.BigConfigList(7)
         ' The sensor type must be set before the curve and the input port. Its change handler
         ' refills ComboBox2 and resets ComboBox6, so setting it later would overwrite the stored
         ' choices with defaults. That handler runs only when the index actually changes.
-        ComboBox1.SelectedIndex = CInt(BigConfig1.ConfigList(37).IndataValue)
-        ComboBox2.SelectedIndex = CInt(BigConfig1.ConfigList(38).IndataValue)
-        ComboBox3.SelectedIndex = CInt(BigConfig1.ConfigList(39).IndataValue)
-        EditConfig_12.CValue = BigConfig1.ConfigList(70).IndataValue
+        ComboBox1.SelectedIndex = SensorConfig.ConfigList(37).IndataValue
+        ComboBox2.SelectedIndex = SensorConfig.ConfigList(38).IndataValue
+        ComboBox3.SelectedIndex = SensorConfig.ConfigList(39).IndataValue
+        EditConfig_12.CValue = SensorConfig.ConfigList(70).IndataValue
         ' Setting the port here runs the clash check against sensor 1, so a stored clash pops a
         ' message box during the read.
-        ComboBox6.SelectedIndex = CInt(BigConfig1.ConfigList(73).IndataValue)
-        ComboBox4.SelectedIndex = CInt(BigConfig1.ConfigList(71).IndataValue)
-        EditConfig_5.CValue = BigConfig1.ConfigList(72).IndataValue
+        ComboBox6.SelectedIndex = SensorConfig.ConfigList(73).IndataValue
+        ComboBox4.SelectedIndex = SensorConfig.ConfigList(71).IndataValue
+        EditConfig_5.CValue = SensorConfig.ConfigList(72).IndataValue
 
         ' Only a stored 1 counts as enabled. Any other value reads as unchecked and is written
         ' back as 0.
-        CheckBox4.Checked = CBool(IIf(BigConfig1.ConfigList(40).IndataValue = 1, True, False))
-        EditConfig_1.CValue = BigConfig1.ConfigList(41).IndataValue
-        EditConfig_2.CValue = BigConfig1.ConfigList(42).IndataValue
+        CheckBox4.Checked = IIf(SensorConfig.ConfigList(40).IndataValue = 1, True, False)
+        EditConfig_1.CValue = SensorConfig.ConfigList(41).IndataValue
+        EditConfig_2.CValue = SensorConfig.ConfigList(42).IndataValue
 
-        CheckBox2.Checked = CBool(IIf(BigConfig1.ConfigList(43).IndataValue = 1, True, False))
-        EditConfig_4.CValue = BigConfig1.ConfigList(44).IndataValue
-        EditConfig_3.CValue = BigConfig1.ConfigList(45).IndataValue
+        CheckBox2.Checked = IIf(SensorConfig.ConfigList(43).IndataValue = 1, True, False)
+        EditConfig_4.CValue = SensorConfig.ConfigList(44).IndataValue
+        EditConfig_3.CValue = SensorConfig.ConfigList(45).IndataValue
 
-        CheckBox3.Checked = CBool(IIf(BigConfig1.ConfigList(46).IndataValue = 1, True, False))
-        EditConfig_7.CValue = BigConfig1.ConfigList(47).IndataValue
-        EditConfig_8.CValue = BigConfig1.ConfigList(48).IndataValue
-        EditConfig_6.CValue = BigConfig1.ConfigList(49).IndataValue
+        CheckBox3.Checked = IIf(SensorConfig.ConfigList(46).IndataValue = 1, True, False)
+        EditConfig_7.CValue = SensorConfig.ConfigList(47).IndataValue
+        EditConfig_8.CValue = SensorConfig.ConfigList(48).IndataValue
+        EditConfig_6.CValue = SensorConfig.ConfigList(49).IndataValue
 
-        CheckBox1.Checked = CBool(IIf(BigConfig1.ConfigList(50).IndataValue = 1, True, False))
-        EditConfig_11.CValue = BigConfig1.ConfigList(51).IndataValue
-        EditConfig_9.CValue = BigConfig1.ConfigList(52).IndataValue
-        EditConfig_10.CValue = BigConfig1.ConfigList(53).IndataValue
-        BigConfig1 = Nothing
+        CheckBox1.Checked = IIf(SensorConfig.ConfigList(50).IndataValue = 1, True, False)
+        EditConfig_11.CValue = SensorConfig.ConfigList(51).IndataValue
+        EditConfig_9.CValue = SensorConfig.ConfigList(52).IndataValue
+        EditConfig_10.CValue = SensorConfig.ConfigList(53).IndataValue
+        SensorConfig = Nothing
 
         ' The cloud duration lives in table 4, not table 7. A stored value outside 1-1000 makes
         ' NumericUpDown.Value throw ArgumentOutOfRangeException, and ReadValue does not catch it.
-        NumericUpDown1.Value = CInt(ContrConfig.BigConfigList(4).ConfigList(9).IndataValue)
+        NumericUpDown1.Value = ContrConfig.BigConfigList(4).ConfigList(9).IndataValue
     End Sub
     ''' <summary>
     ''' 写入参数
@@ -238,42 +238,42 @@ Public Class Frm_Sensor2_SG636_2G
     ''' <remarks></remarks>
     Private Sub WriteValue()
         Try
-            Dim BigConfig1 As BigConfig
-            BigConfig1 = ContrConfig.BigConfigList(7)
+            Dim SensorConfig As BigConfig
+            SensorConfig = ContrConfig.BigConfigList(7)
             '-------------注意编译器从0开始 而通信协议从1开始---------------
 
 
-            BigConfig1.ConfigList(37).IndataValue = CUShort(ComboBox1.SelectedIndex)
-            BigConfig1.ConfigList(38).IndataValue = CUShort(ComboBox2.SelectedIndex)
-            BigConfig1.ConfigList(39).IndataValue = CUShort(ComboBox3.SelectedIndex)
-            BigConfig1.ConfigList(70).IndataValue = CUShort(EditConfig_12.CValue)
-            BigConfig1.ConfigList(73).IndataValue = CUShort(ComboBox6.SelectedIndex)
-            BigConfig1.ConfigList(71).IndataValue = CUShort(ComboBox4.SelectedIndex)
-            BigConfig1.ConfigList(72).IndataValue = CUShort(EditConfig_5.CValue)
+            SensorConfig.ConfigList(37).IndataValue = ComboBox1.SelectedIndex
+            SensorConfig.ConfigList(38).IndataValue = ComboBox2.SelectedIndex
+            SensorConfig.ConfigList(39).IndataValue = ComboBox3.SelectedIndex
+            SensorConfig.ConfigList(70).IndataValue = EditConfig_12.CValue
+            SensorConfig.ConfigList(73).IndataValue = ComboBox6.SelectedIndex
+            SensorConfig.ConfigList(71).IndataValue = ComboBox4.SelectedIndex
+            SensorConfig.ConfigList(72).IndataValue = EditConfig_5.CValue
 
             ' Enable flags are stored as 1 or 0, matching the = 1 test in ReadValue.
-            BigConfig1.ConfigList(40).IndataValue = IIf(CheckBox4.Checked, 1, 0)
-            BigConfig1.ConfigList(41).IndataValue = CUShort(EditConfig_1.CValue)
-            BigConfig1.ConfigList(42).IndataValue = CUShort(EditConfig_2.CValue)
+            SensorConfig.ConfigList(40).IndataValue = IIf(CheckBox4.Checked, 1, 0)
+            SensorConfig.ConfigList(41).IndataValue = EditConfig_1.CValue
+            SensorConfig.ConfigList(42).IndataValue = EditConfig_2.CValue
 
-            BigConfig1.ConfigList(43).IndataValue = IIf(CheckBox2.Checked, 1, 0)
-            BigConfig1.ConfigList(44).IndataValue = CUShort(EditConfig_4.CValue)
-            BigConfig1.ConfigList(45).IndataValue = CUShort(EditConfig_3.CValue)
+            SensorConfig.ConfigList(43).IndataValue = IIf(CheckBox2.Checked, 1, 0)
+            SensorConfig.ConfigList(44).IndataValue = EditConfig_4.CValue
+            SensorConfig.ConfigList(45).IndataValue = EditConfig_3.CValue
 
-            BigConfig1.ConfigList(46).IndataValue = IIf(CheckBox3.Checked, 1, 0)
-            BigConfig1.ConfigList(47).IndataValue = CUShort(EditConfig_7.CValue)
-            BigConfig1.ConfigList(48).IndataValue = CUShort(EditConfig_8.CValue)
-            BigConfig1.ConfigList(49).IndataValue = CUShort(EditConfig_6.CValue)
+            SensorConfig.ConfigList(46).IndataValue = IIf(CheckBox3.Checked, 1, 0)
+            SensorConfig.ConfigList(47).IndataValue = EditConfig_7.CValue
+            SensorConfig.ConfigList(48).IndataValue = EditConfig_8.CValue
+            SensorConfig.ConfigList(49).IndataValue = EditConfig_6.CValue
 
-            BigConfig1.ConfigList(50).IndataValue = IIf(CheckBox1.Checked, 1, 0)
-            BigConfig1.ConfigList(51).IndataValue = CUShort(EditConfig_11.CValue)
-            BigConfig1.ConfigList(52).IndataValue = CUShort(EditConfig_9.CValue)
-            BigConfig1.ConfigList(53).IndataValue = CUShort(EditConfig_10.CValue)
-            BigConfig1 = Nothing
+            SensorConfig.ConfigList(50).IndataValue = IIf(CheckBox1.Checked, 1, 0)
+            SensorConfig.ConfigList(51).IndataValue = EditConfig_11.CValue
+            SensorConfig.ConfigList(52).IndataValue = EditConfig_9.CValue
+            SensorConfig.ConfigList(53).IndataValue = EditConfig_10.CValue
+            SensorConfig = Nothing
 
             '-------------注意编译器从0开始 而通信协议从1开始---------------
 
-            ContrConfig.BigConfigList(4).ConfigList(9).IndataValue = CUShort(NumericUpDown1.Value)
+            ContrConfig.BigConfigList(4).ConfigList(9).IndataValue = NumericUpDown1.Value
 
         Catch ex As Exception
             MsgBox(ex.Message & vbCr & "Error:" & Me.Name & ".WriteValue", MsgBoxStyle.Critical)
@@ -382,7 +382,7 @@ Public Class Frm_Sensor2_SG636_2G
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         CurveDefine.Sensor_ID = 2
-        CurveDefine.Curve_Index = CByte(ComboBox2.SelectedIndex)
+        CurveDefine.Curve_Index = ComboBox2.SelectedIndex
         CurveDefine.Curve_Name = ComboBox2.Text
 
 
@@ -435,7 +435,7 @@ Public Class Frm_Sensor2_SG636_2G
         ' Integer division truncates before the divide by 10. Example: CValue 90 and FreLimit 500
         ' give 90*500\100 = 450, shown as "90%(45.0Hz)". CValue 33 and FreLimit 505 give 16665\100
         ' = 166, shown as 16.6Hz.
-        Me.EditConfig_12.CView = CStr(Me.EditConfig_12.CValue) & "%(" & Format((Me.EditConfig_12.CValue * FreLimit \ 100) / 10, "0.0") & "Hz)"
+        Me.EditConfig_12.CView = Me.EditConfig_12.CValue & "%(" & Format((Me.EditConfig_12.CValue * FreLimit \ 100) / 10, "0.0") & "Hz)"
     End Sub
     Private Sub EditConfig_12_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditConfig_12.Load
     End Sub
@@ -444,12 +444,12 @@ Public Class Frm_Sensor2_SG636_2G
         If ContrConfig.BigConfigList(7).ConfigList(36).IndataValue <> 0 Then '可编程传感器1的参数产生变化
             ' Index 0 on sensor 1 means no port is used. Any other matching index is a clash, so
             ' the choice reverts to the last accepted index kept in Tag. Before the first accepted
-            ' choice, Tag is Nothing, which CInt turns into 0.
+            ' choice, Tag is Nothing, which reads as 0.
             If ContrConfig.BigConfigList(7).ConfigList(36).IndataValue = ComboBox6.SelectedIndex Then
                 MsgBox(Info(Parameter.info_Text.同样的设置已经存在输入口), MsgBoxStyle.Information, Info(Parameter.info_Text.提示))
                 ' When the old index differs, this assignment re-enters this handler, which
                 ' updates Tag and Panel8 before this call finishes.
-                ComboBox6.SelectedIndex = CInt(ComboBox6.Tag)
+                ComboBox6.SelectedIndex = ComboBox6.Tag
             End If
         End If
 

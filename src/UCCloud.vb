@@ -48,10 +48,9 @@ Public Class UCCloud
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
 
-        Dim _hv As MsgBoxResult = MsgBox(Info(info_Text.确定删除), MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, Info(info_Text.警告))
-        If _hv = MsgBoxResult.Ok Then
+        If MsgBox(Info(info_Text.确定删除), MsgBoxStyle.Exclamation + MsgBoxStyle.OkCancel, Info(info_Text.警告)) = MsgBoxResult.Ok Then
             ' The row must sit inside a parent when deleted, or this line throws.
             Me.Parent.Controls.Remove(Me)
             ' The row is already out of the parent, so handlers see the list without it and find
@@ -91,7 +90,7 @@ Public Class UCCloud
         ToolTip1.RemoveAll()
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
     End Sub
 
