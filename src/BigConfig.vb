@@ -1,7 +1,7 @@
 Public Class BigConfig
     Private _Addr As UInt32
     Private _Name As String
-    Private _ReadValue As Boolean
+    Private _IfRWValue As Boolean
     Private _ConfigList As New List(Of Config)
 
 #Region "属性"
@@ -26,10 +26,10 @@ Public Class BigConfig
     '是否轮循更新数据
     Public Property IfRWValue() As Boolean
         Get
-            Return _ReadValue
+            Return _IfRWValue
         End Get
         Set(ByVal value As Boolean)
-            _ReadValue = value
+            _IfRWValue = value
         End Set
     End Property
 
@@ -51,7 +51,7 @@ Public Class BigConfig
     ''' UInt16 or CUShort throws. All three values start equal, so nothing is pending.
     ''' </summary>
     Public Sub New(ByVal InitValue As UInt16(), ByVal Addr As UInt32, ByVal Count As Integer, ByVal _Name As String)
-        For i As Integer = 0 To Count - 1 Step 1
+        For i As Integer = 0 To Count - 1
             Dim Cfg As New Config
             Cfg.InitValue = InitValue(i)
             Cfg.IndataValue = InitValue(i)
@@ -67,7 +67,7 @@ Public Class BigConfig
         If Me.ConfigList Is Nothing Then Return False
         ' Both values take the device data, which clears any edit held in IndataValue.
         If ReadWriteData(ModAddr, 3, CUShort(Me.Addr), CUShort(Me.ConfigList.Count), 0) Then
-            For i As Integer = 0 To Me.ConfigList.Count - 1 Step 1
+            For i As Integer = 0 To Me.ConfigList.Count - 1
                 Me.ConfigList(i).IndataValue = InData(i)
                 Me.ConfigList(i).ModValue = InData(i)
             Next
@@ -83,7 +83,7 @@ Public Class BigConfig
         ' Only ModValue is refreshed, so pending edits in IndataValue survive and are compared
         ' against current device data.
         If ReadWriteData(ModAddr, 3, CUShort(Me.Addr), CUShort(Me.ConfigList.Count), 0) Then
-            For i As Integer = 0 To Me.ConfigList.Count - 1 Step 1
+            For i As Integer = 0 To Me.ConfigList.Count - 1
                 Me.ConfigList(i).ModValue = InData(i)
             Next
             Return True
@@ -100,8 +100,8 @@ Public Class BigConfig
     ''' </summary>
     Public Function WriteConfig(ByVal BarValue As Byte, ByVal AvgBar As Byte) As Boolean
         Dim Index As Int16
-        Dim AvgRes As Double = CDbl(AvgBar) / Me.ConfigList.Count
-        For Index = 0 To Me.ConfigList.Count - 1 Step 1
+        Dim AvgRes As Double = AvgBar / Me.ConfigList.Count
+        For Index = 0 To Me.ConfigList.Count - 1
 
             If Me.ConfigList(Index).IndataValue <> Me.ConfigList(Index).ModValue Then
 

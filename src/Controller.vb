@@ -74,7 +74,7 @@ Public Class Controller
 
         For Each BC As BigConfig In Me.BigConfigList
             If BC.ReadConfig() Then
-                SetProgressBarValue(CByte(val * i))
+                SetProgressBarValue(val * i)
             Else
                 Return False
 
@@ -93,7 +93,7 @@ Public Class Controller
         For Each BC As BigConfig In Me.BigConfigList
             If CancelFlag Then Return False
             If BC.ReadModValue Then
-                SetProgressBarValue(CByte(val * i))
+                SetProgressBarValue(val * i)
             Else
                 Return False
             End If
@@ -115,7 +115,7 @@ Public Class Controller
 
         For Each BC As BigConfig In Me.BigConfigList
             '修改
-            If BC.WriteConfig(CByte(30 + CByte(i * Count)), Count) Then i += 1 Else Return False
+            If BC.WriteConfig(CByte(30 + i * Count), Count) Then i += 1 Else Return False
 
         Next
         SetProgressBarValue(-1)

@@ -48,14 +48,14 @@ Public Class Frm_GenOptions_SG363_2G
             End With
 
         Catch ex As Exception
-            MsgBox(ex.Message & Chr(13) & "Error:" & Me.Name & ".ReadValue", 16)
+            MsgBox(ex.Message & vbCr & "Error:" & Me.Name & ".ReadValue", MsgBoxStyle.Critical)
         End Try
     End Sub
 
     Private Sub WriteValue()
         Try
             With Define.ContrConfig.BigConfigList(5)
-                ' With nothing selected this stores -1.
+                ' With nothing selected, -1 does not fit an entry and ends in the error message.
                 .ConfigList(0).IndataValue = Me.ComboBox1.SelectedIndex
                 ' Values are copied raw in both directions, and no scaling is applied here.
                 .ConfigList(1).IndataValue = Me.EditConfig_2.CValue
@@ -67,7 +67,7 @@ Public Class Frm_GenOptions_SG363_2G
                 .ConfigList(3).IndataValue = IIf(Me.CheckBox1.Checked, 1, 0)
             End With
         Catch ex As Exception
-            MsgBox(ex.Message & Chr(13) & "Error:" & Me.Name & ".WriteValue", 16)
+            MsgBox(ex.Message & vbCr & "Error:" & Me.Name & ".WriteValue", MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Sub Linguister()

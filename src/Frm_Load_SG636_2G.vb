@@ -75,7 +75,7 @@ Public Class Frm_Load_SG636_2G
             LoadConfig.ConfigList(2).IndataValue = EditConfig_3.CValue '额定功率
             LoadConfig.ConfigList(3).IndataValue = IIf(CheckBox2.Checked = True, 1, 0) '过流保护
             LoadConfig.ConfigList(4).IndataValue = EditConfig_6.CValue '过载电流
-            ' With no selection, -1 is written back.
+            ' With no selection, -1 does not fit an entry and ends in the error message.
             LoadConfig.ConfigList(5).IndataValue = ComboBox3.SelectedIndex '过流保护动作
             LoadConfig.ConfigList(6).IndataValue = ComboBox1.SelectedIndex '过流类型
             LoadConfig.ConfigList(7).IndataValue = EditConfig_4.CValue '延时值

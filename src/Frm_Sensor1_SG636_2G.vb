@@ -210,7 +210,7 @@ Public Class Frm_Sensor1_SG636_2G
     Private Sub WriteValue()
         Try
             Dim SensorConfig As BigConfig = ContrConfig.BigConfigList(7)
-            ' An empty selection is written as -1.
+            ' An empty selection (-1) does not fit an entry and ends in the error message.
             SensorConfig.ConfigList(0).IndataValue = ComboBox1.SelectedIndex
             SensorConfig.ConfigList(1).IndataValue = ComboBox2.SelectedIndex
             SensorConfig.ConfigList(2).IndataValue = ComboBox3.SelectedIndex

@@ -18,56 +18,56 @@ Public Class MACAddr
             ' "1A" becomes "&H01A", which is 26.
             Return (CUShort("&H0" & txtMAC1.Text))
         End Get
-        Set(ByVal IPV As UInt16)
-            _MAC1 = IPV
+        Set(ByVal value As UInt16)
+            _MAC1 = value
             ' Pads one hex digit to two, so 5 shows as "05". Only the last two hex digits are
             ' kept, so &H1AB shows as "AB".
-            txtMAC1.Text = Strings.Right("0" & Hex(IPV), 2)
+            txtMAC1.Text = Strings.Right("0" & Hex(value), 2)
         End Set
     End Property
     Public Property MAC2() As UInt16
         Get
             Return (CUShort("&H0" & txtMAC2.Text))
         End Get
-        Set(ByVal IPV As UInt16)
-            _MAC2 = IPV
-            txtMAC2.Text = Strings.Right("0" & Hex(IPV), 2)
+        Set(ByVal value As UInt16)
+            _MAC2 = value
+            txtMAC2.Text = Strings.Right("0" & Hex(value), 2)
         End Set
     End Property
     Public Property MAC3() As UInt16
         Get
             Return (CUShort("&H0" & txtMAC3.Text))
         End Get
-        Set(ByVal IPV As UInt16)
-            _MAC3 = IPV
-            txtMAC3.Text = Strings.Right("0" & Hex(IPV), 2)
+        Set(ByVal value As UInt16)
+            _MAC3 = value
+            txtMAC3.Text = Strings.Right("0" & Hex(value), 2)
         End Set
     End Property
     Public Property MAC4() As UInt16
         Get
             Return (CUShort("&H0" & txtMAC4.Text))
         End Get
-        Set(ByVal IPV As UInt16)
-            _MAC4 = IPV
-            txtMAC4.Text = Strings.Right("0" & Hex(IPV), 2)
+        Set(ByVal value As UInt16)
+            _MAC4 = value
+            txtMAC4.Text = Strings.Right("0" & Hex(value), 2)
         End Set
     End Property
     Public Property MAC5() As UInt16
         Get
             Return (CUShort("&H0" & txtMAC5.Text))
         End Get
-        Set(ByVal IPV As UInt16)
-            _MAC5 = IPV
-            txtMAC5.Text = Strings.Right("0" & Hex(IPV), 2)
+        Set(ByVal value As UInt16)
+            _MAC5 = value
+            txtMAC5.Text = Strings.Right("0" & Hex(value), 2)
         End Set
     End Property
     Public Property MAC6() As UInt16
         Get
             Return (CUShort("&H0" & txtMAC6.Text))
         End Get
-        Set(ByVal IPV As UInt16)
-            _MAC6 = IPV
-            txtMAC6.Text = Strings.Right("0" & Hex(IPV), 2)
+        Set(ByVal value As UInt16)
+            _MAC6 = value
+            txtMAC6.Text = Strings.Right("0" & Hex(value), 2)
         End Set
     End Property
 
@@ -86,7 +86,7 @@ Public Class MACAddr
     Private Sub txtMAC1_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtMAC6.KeyPress, txtMAC5.KeyPress, txtMAC4.KeyPress, txtMAC3.KeyPress, txtMAC2.KeyPress, txtMAC1.KeyPress
         ' Handled stops Enter or the dot from being inserted. The sixth field has no case, so
         ' focus stays there.
-        If e.KeyChar = ChrW(13) Or e.KeyChar = "." Then
+        If e.KeyChar = vbCr Or e.KeyChar = "." Then
             e.Handled = True
             Select Case sender.name
                 Case txtMAC1.Name
@@ -123,13 +123,12 @@ Public Class MACAddr
     End Sub
 
     Private Sub txtMAC6_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMAC6.KeyUp, txtMAC5.KeyUp, txtMAC4.KeyUp, txtMAC3.KeyUp, txtMAC2.KeyUp, txtMAC1.KeyUp
-        If e.KeyValue = 67 And e.Control Then Exit Sub
+        If e.KeyValue = Keys.C And e.Control Then Exit Sub
         ' Moves on only when the field holds two characters and the key was not Backspace.
-        If Len(sender.text) >= 2 And e.KeyValue <> 8 Then
+        If Len(sender.text) >= 2 And e.KeyValue <> Keys.Back Then
             Select Case e.KeyValue
-                ' These are the top-row digits, the keypad digits and A to F. Other keys, such as
-                ' Tab or the arrows, never jump focus.
-                Case 48 To 57, 96 To 105, 65 To 70
+                ' Other keys, such as Tab or the arrows, never jump focus.
+                Case Keys.D0 To Keys.D9, Keys.NumPad0 To Keys.NumPad9, Keys.A To Keys.F
                     Select Case sender.name
                         Case txtMAC1.Name
                             txtMAC2.Focus()
@@ -157,7 +156,7 @@ Public Class MACAddr
         ' KeyDown fires before Backspace deletes anything, so only a field that was already empty
         ' steps back. Placing the caret at the end of the previous field lets the next Backspace
         ' delete its last digit.
-        If Len(sender.text) = 0 And e.KeyValue = 8 Then
+        If Len(sender.text) = 0 And e.KeyValue = Keys.Back Then
             Select Case sender.name
                 Case txtMAC6.Name
                     txtMAC5.Focus()

@@ -100,7 +100,7 @@ Module PrintConfig
 
     Private Sub pd_PrintPage(ByVal sender As Object, ByVal ev As System.Drawing.Printing.PrintPageEventArgs)
         Dim count As Integer = 0
-        Dim Err_num As Single = 0
+        Dim LineTop As Single = 0
         Dim PageLine As Integer = 0
         Dim left As Single = ev.MarginBounds.Left - 20
         Dim top As Single = ev.MarginBounds.Top - 50
@@ -132,16 +132,16 @@ Module PrintConfig
             ' The first half of the rows goes in the left column. The rest goes 350 units to the
             ' right, starting again at top.
             If count < PageLine / 2 Then
-                Err_num = top + count * (printFont.GetHeight(ev.Graphics) + 1)
+                LineTop = top + count * (printFont.GetHeight(ev.Graphics) + 1)
 
                 ev.Graphics.DrawString(line, printFont, Brushes.Black, _
-                                   left, Err_num, New StringFormat())
+                                   left, LineTop, New StringFormat())
 
 
             Else
-                Err_num = top + (count - PageLine / 2) * (printFont.GetHeight(ev.Graphics) + 1)
+                LineTop = top + (count - PageLine / 2) * (printFont.GetHeight(ev.Graphics) + 1)
                 ev.Graphics.DrawString(line, printFont, Brushes.Black, _
-                                   left + 350, Err_num, New StringFormat())
+                                   left + 350, LineTop, New StringFormat())
 
             End If
             count = count + 1
