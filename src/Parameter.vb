@@ -6,67 +6,67 @@
 Module Parameter
 
     '------------+使能+---------------
-    Public Enable_C() As String = New System.String() {"使能", "不使能"}
-    Public Enable_E() As String = New System.String() {"Enable", "Disable"}
+    Public Enable_C() As String = {"使能", "不使能"}
+    Public Enable_E() As String = {"Enable", "Disable"}
     '通讯方式
-    Public ComPort_C() As String = New System.String() {"LINK", "RS485"}
+    Public ComPort_C() As String = {"LINK", "RS485"}
     ''' <summary>
     ''' Same labels as ComPort_C. It must still stay in step with ComPort_C if either list changes.
     ''' </summary>
-    Public ComPort_E() As String = New System.String() {"LINK", "RS485"}
+    Public ComPort_E() As String = {"LINK", "RS485"}
     '网络类型
-    Public EthernetType_C() As String = New System.String() {"Cloud(云连接)", "TCP/IP MODBUS"}
-    Public EthernetType_E() As String = New System.String() {"Cloud", "TCP/IP MODBUS"}
+    Public EthernetType_C() As String = {"Cloud(云连接)", "TCP/IP MODBUS"}
+    Public EthernetType_E() As String = {"Cloud", "TCP/IP MODBUS"}
     '网络-LINK口设备类型
-    Public LinkSet_C() As String = New System.String() {"Modbus", "动环监控"}
-    Public LinkSet_E() As String = New System.String() {"Modbus", "Dynamic Environment Monitoring System"}
+    Public LinkSet_C() As String = {"Modbus", "动环监控"}
+    Public LinkSet_E() As String = {"Modbus", "Dynamic Environment Monitoring System"}
 
     '语言
-    Public Language_C() As String = New System.String() {"简体中文", "英文", "其他"}
+    Public Language_C() As String = {"简体中文", "英文", "其他"}
     ''' <summary>
     ''' Only Language, InputAv and OutputAv have a _TW form. Any other list has only the _C and _E
     ''' forms.
     ''' </summary>
-    Public Language_TW() As String = New System.String() {"簡體中文", "英文", "其他"}
-    Public Language_E() As String = New System.String() {"Chinese", "English", "Other"}
+    Public Language_TW() As String = {"簡體中文", "英文", "其他"}
+    Public Language_E() As String = {"Chinese", "English", "Other"}
     ''' <summary>
     ''' Only one baud rate is offered, so a list built from this array has a single entry.
     ''' </summary>
-    Public Bit_C() As String = New System.String() {"9600"}
-    Public Bit_E() As String = New System.String() {"9600"}
+    Public Bit_C() As String = {"9600"}
+    Public Bit_E() As String = {"9600"}
     '设备类型
-    Public ContrType_C() As String = New System.String() {"HGM6110", "HGM6120", "HGM7X10", "HGM7X20", "其他"}
-    Public ContrType_E() As String = New System.String() {"HGM6110", "HGM6120", "HGM7X10", "HGM7X20", "Other"}
+    Public ContrType_C() As String = {"HGM6110", "HGM6120", "HGM7X10", "HGM7X20", "其他"}
+    Public ContrType_E() As String = {"HGM6110", "HGM6120", "HGM7X10", "HGM7X20", "Other"}
 
     '输入有效
-    Public InputAv_C() As String = New System.String() {"闭合有效", "断开有效"}
-    Public InputAv_TW() As String = New System.String() {"閉合有效", "斷開有效"}
-    Public InputAv_E() As String = New System.String() {"Close to Activate", "Open to Activate"}
+    Public InputAv_C() As String = {"闭合有效", "断开有效"}
+    Public InputAv_TW() As String = {"閉合有效", "斷開有效"}
+    Public InputAv_E() As String = {"Close to Activate", "Open to Activate"}
     '输出有效
-    Public OutputAv_C() As String = New System.String() {"常开输出", "常闭输出"}
-    Public OutputAv_TW() As String = New System.String() {"常開輸出", "常閉輸出"}
-    Public OutputAv_E() As String = New System.String() {"Output(N/O)", "Output(N/C)"}
+    Public OutputAv_C() As String = {"常开输出", "常闭输出"}
+    Public OutputAv_TW() As String = {"常開輸出", "常閉輸出"}
+    Public OutputAv_E() As String = {"Output(N/O)", "Output(N/C)"}
     ''' <summary>
     ''' Six module types. ModuleType_E must also hold six, in the same order.
     ''' </summary>
-    Public ModuleType_C() As String = New System.String() {"AMF模块", "单机自启动模块", "单机并联模块", "市电与单机并联模块", "市电与母排并联模块", "母排与母排并联模块"}
-    Public ModuleType_E() As String = New System.String() {"AMF moudle", "Single unit self-starting module", "Unit-unit parallel module", "Mains-unit parallel module", "Mains-bus parallel module", "Bus-bus parallel module"}
+    Public ModuleType_C() As String = {"AMF模块", "单机自启动模块", "单机并联模块", "市电与单机并联模块", "市电与母排并联模块", "母排与母排并联模块"}
+    Public ModuleType_E() As String = {"AMF moudle", "Single unit self-starting module", "Unit-unit parallel module", "Mains-unit parallel module", "Mains-bus parallel module", "Bus-bus parallel module"}
     ''' <summary>
     ''' The wiring-system codes are the same in both languages, but the two lists still have to
     ''' match by position.
     ''' </summary>
-    Public ACSystem_C() As String = New System.String() {"3P4W", "3P3W", "2P3W", "1P2W"}
-    Public ACSystem_E() As String = New System.String() {"3P4W", "3P3W", "2P3W", "1P2W"}
+    Public ACSystem_C() As String = {"3P4W", "3P3W", "2P3W", "1P2W"}
+    Public ACSystem_E() As String = {"3P4W", "3P3W", "2P3W", "1P2W"}
     '----------------------------继电器输出
-    Public Output_C() As String = New System.String() {"00 未使用", "01 输入口1有效", "02 输入口2有效", "03 RS485通信失败输出", "04 网络通信失败输出", "05 LINK通信失败输出", "06 保留", "07 保留", "08 保留", "09 保留"}
-    Public Output_E() As String = New System.String() {"00 Not Used", "01 Digital Input 1 Active", "02 Digital Input 2 Active", "03 RS485 Communication Failure", "04 Network Communication Failure", "05 LINK Communication Failure", "06 Reserved", "07 Reserved", "08 Reserved", "09 Reserved"}
+    Public Output_C() As String = {"00 未使用", "01 输入口1有效", "02 输入口2有效", "03 RS485通信失败输出", "04 网络通信失败输出", "05 LINK通信失败输出", "06 保留", "07 保留", "08 保留", "09 保留"}
+    Public Output_E() As String = {"00 Not Used", "01 Digital Input 1 Active", "02 Digital Input 2 Active", "03 RS485 Communication Failure", "04 Network Communication Failure", "05 LINK Communication Failure", "06 Reserved", "07 Reserved", "08 Reserved", "09 Reserved"}
     ''' <summary>
     ''' Follows the same rule as Output_C: ten entries numbered by position, with 03 to 09 reserved.
     ''' </summary>
-    Public Input_C() As String = New System.String() {"00 未使用", "01 灯测试", "02 远程控制禁止", "03 保留", "04 保留", "05 保留", "06 保留", "07 保留", "08 保留", "09 保留"}
-    Public Input_E() As String = New System.String() {"00 Not Used", "01 Lamp Test", "02 Remote control inhibited", "03 Reserved", "04 Reserved", "05 Reserved", "06 Reserved", "07 Reserved", "08 Reserved", "09 Reserved"}
+    Public Input_C() As String = {"00 未使用", "01 灯测试", "02 远程控制禁止", "03 保留", "04 保留", "05 保留", "06 保留", "07 保留", "08 保留", "09 保留"}
+    Public Input_E() As String = {"00 Not Used", "01 Lamp Test", "02 Remote control inhibited", "03 Reserved", "04 Reserved", "05 Reserved", "06 Reserved", "07 Reserved", "08 Reserved", "09 Reserved"}
     '常用提示字符串
-    Public info_Text_C() As String = New System.String() {"通讯失败！", "读取数据失败！", "写入数据失败！", "文件类型错误！", "打开文件时出错！",
+    Public info_Text_C() As String = {"通讯失败！", "读取数据失败！", "写入数据失败！", "文件类型错误！", "打开文件时出错！",
                                                         "提示", "警告", "错误", "读取配置完成！", "模块配置写入完成！", "未连接", "已连接",
                                                          "此次操作将会从模块中彻底删除所" & vbCrLf & "有的事件日志，你确信这样做吗？", "字符不存在,请选用其它字符！",
                                                          "误差太大,不能写入！", " 严 重 故 障 ", " 一 般 告 警 ", " 跳 闸 报 警 ",
@@ -143,7 +143,7 @@ Module Parameter
     ''' and 37 contain vbCrLf, so they show as several lines. Entries 43 and 44 have the same text,
     ''' "Failure!!", but remain separate members.
     ''' </summary>
-    Public info_Text_E() As String = New System.String() {"The communication failure!", "Read data failure!", "The download data failure!", "Document type mistake!", "Open the document come amiss!",
+    Public info_Text_E() As String = {"The communication failure!", "Read data failure!", "The download data failure!", "Document type mistake!", "Open the document come amiss!",
                                                         "Info", "Warn", "Error", "The data reads to complete", "The data writes in to complete", "COM Err", "COM OK",
                                                         "This time operation will from delete all " & vbCrLf & "clearance logs thoroughly in the module, " & vbCrLf & "do you make sure to do like this?",
                                                         "Character does not exist, please choose other characters!",
@@ -160,7 +160,7 @@ Module Parameter
                                                         "Input display string", "The wrong format", "Contains illegal characters", "Success", "Failure!!", "Failure!!", "Do you make sure to delete this moudle?",
                                                         "Please select the suitable model", "Please select printer", "Check Failure", "Shutdown", "Warning"}
     '----------------------------时区选择
-    Public UTC_C() As String = New System.String() {"(UTC)卡萨布兰卡", "(UTC)都柏林，爱丁堡，里斯本，伦敦", "(UTC)蒙罗维亚，雷克雅未克", "(UTC+01:00)阿姆斯特丹，柏林，伯尔尼，罗马，斯德哥尔摩，维也纳", _
+    Public UTC_C() As String = {"(UTC)卡萨布兰卡", "(UTC)都柏林，爱丁堡，里斯本，伦敦", "(UTC)蒙罗维亚，雷克雅未克", "(UTC+01:00)阿姆斯特丹，柏林，伯尔尼，罗马，斯德哥尔摩，维也纳", _
                                                      "(UTC+01:00)布鲁塞尔，哥本哈根，马德里，巴黎", "(UTC+01:00)贝尔格莱德，布拉迪斯拉发，布达佩斯，卢布尔雅那，布拉格", _
                                                      "(UTC+01:00)萨拉热窝，斯科普里，华沙，萨格勒布", "(UTC+01:00)中非西部", _
                                                      "(UTC+02:00)安曼", "(UTC+02:00)雅典，布加勒斯特，伊斯坦布尔", _
@@ -191,7 +191,7 @@ Module Parameter
     ''' and the -1:00 Azores entry comes after all the eastern zones. Some offsets are +3:30, +5:45
     ''' and -4:30, so an offset cannot be kept as whole hours. Do not sort either list on its own.
     ''' </summary>
-    Public UTC_E() As String = New System.String() {"(GMT) Casablanca", "(GMT) Greenwich Mean Time : Dublin, Edinburgh, Lisbon, London", "(GMT) Monrovia, Reykjavik", "(GMT+01:00) Amsterdam, Berlin, Bern, Rome, Stockholm, Vienna", _
+    Public UTC_E() As String = {"(GMT) Casablanca", "(GMT) Greenwich Mean Time : Dublin, Edinburgh, Lisbon, London", "(GMT) Monrovia, Reykjavik", "(GMT+01:00) Amsterdam, Berlin, Bern, Rome, Stockholm, Vienna", _
                                                      "(GMT+01:00) Brussels, Copenhagen, Madrid, Paris", "(GMT+01:00) Belgrade, Bratislava, Budapest, Ljubljana, Prague", _
                                                      "(GMT+01:00) Sarajevo, Skopje, Warsaw, Zagreb", "(GMT+01:00) West Central Africa", _
                                                      "(GMT+02:00) Amman", "(GMT+02:00) Athens, Bucharest, Istanbul", _
