@@ -190,14 +190,14 @@ L0:
         '01H, 10H, 地址, 长度,,,,,, CRCL(V5), CRCH ，长度不能大于 60 个 WORD
         Dim RData() As Byte, i, DL, BL, Clength As UInt16
         Dim PyAddr, PO As UInt16
-        Dim Msize As Short
-        Dim Consult As Byte
+        Dim Retries As Short
+        Dim DataStart As Byte
         ReadWriteData = False
         PyAddr = 0 : DL = 0
-        ' Msize is the retry budget for the whole call. It is not reset between chunks, so three
+        ' Retries is the budget for the whole call. It is not reset between chunks, so three
         ' failed attempts in total end the call.
-        Msize = 3
-        Consult = 3
+        Retries = 3
+        DataStart = 3
         On Error GoTo L6
         Com_Hold = True
         Do
@@ -236,35 +236,35 @@ L0:
                             ByteNum = (BL \ 8) + IIf(BL Mod 8 <> 0, 1, 0) + 5
                         End If
                         DL = ByteNum - 5
-                        Consult = 3
+                        DataStart = 3
                     ElseIf FunNum = &H3 Or FunNum = &H4 Then
                         ' Register replies are 2 bytes per word plus address, function, count and
                         ' two CRC bytes. For example, 10 words gives 25 bytes with 20 data bytes
                         ' starting at offset 3.
                         ByteNum = BL * 2 + 5
                         DL = ByteNum - 5
-                        Consult = 3
+                        DataStart = 3
                     ElseIf FunNum = &H5 Then
                         ' Functions 5 and 6 are answered with an 8-byte echo. The 2-byte value
                         ' starts at offset 4, and the length field carries DataLeng as the value
                         ' to write.
                         ByteNum = 8
                         DL = ByteNum - 6
-                        Consult = 4
+                        DataStart = 4
                     ElseIf FunNum = &H6 Then
                         ByteNum = 8
                         DL = ByteNum - 6
-                        Consult = 4
+                        DataStart = 4
                     End If
                 Else
                     ' When the caller supplies ByteNum, function &HC replies have a 2-byte header
                     ' and all other functions have a 3-byte header.
                     If FunNum = &HC Then
                         DL = ByteNum - 4
-                        Consult = 2
+                        DataStart = 2
                     Else
                         DL = ByteNum - 5
-                        Consult = 3
+                        DataStart = 3
                     End If
                 End If
                 ReDim RData(7)
@@ -323,8 +323,8 @@ L0:
                 If COM.BytesToRead = ByteNum Then
                     COM.Read(RData, 0, ByteNum)
                 Else
-                    Msize = Msize - 1
-                    If Msize <= 0 Then GoTo L6
+                    Retries = Retries - 1
+                    If Retries <= 0 Then GoTo L6
                     Continue Do
                 End If
 L1:
@@ -340,21 +340,21 @@ L1:
                     ReDim Preserve InData((DL + 1) \ 2 - 1 + PyAddr)
                     If RData(ByteNum - 2) = CRCL And RData(ByteNum - 1) = CRCH Then
                         For i = 0 To DL - 1 Step 2
-                            InData(i / 2 + PyAddr) = RData(i + Consult)
-                            InData(i / 2 + PyAddr) = (InData(i / 2 + PyAddr) << 8) + RData(i + Consult + 1)
+                            InData(i / 2 + PyAddr) = RData(i + DataStart)
+                            InData(i / 2 + PyAddr) = (InData(i / 2 + PyAddr) << 8) + RData(i + DataStart + 1)
                         Next i
                         ReadWriteData = True
                     End If
                 ElseIf DL = 1 Then
                     ReDim Preserve InData(0)
                     If RData(ByteNum - 2) = CRCL And RData(ByteNum - 1) = CRCH Then
-                        InData(0) = RData(Consult)
+                        InData(0) = RData(DataStart)
                         ReadWriteData = True
                     End If
                 End If
                 If ReadWriteData Then Exit Do
-                Msize = Msize - 1
-                If Msize <= 0 Then GoTo L6
+                Retries = Retries - 1
+                If Retries <= 0 Then GoTo L6
             Loop
             ' Only multi-register reads move on to the next chunk. Single-coil, single-register
             ' and coil functions finish after one exchange.

@@ -38,15 +38,13 @@ Module Mod_Define
         Dim StrC, Str As String
 
         '打印二维码
-        Dim g As Graphics = e.Graphics
-        Dim b1 As Bitmap = image
 
         '得到需要打印的图片区域(数值单位为MM)
 
         Dim rect As RectangleF = New RectangleF(PrinterPara.二维码左边距, PrinterPara.二维码上边距, PrinterPara.二维码大小, PrinterPara.二维码大小)
 
         '打印图片
-        g.DrawImage(b1, rect)
+        e.Graphics.DrawImage(image, rect)
 
         Str = Trim$(ID)
         CharLen = Str.Length
