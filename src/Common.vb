@@ -189,7 +189,7 @@ L0:
         '01H, 04H, 地址, 长度 CRCL(V5), CRCH ，长度不能大于 60 个 WORD
         '01H, 10H, 地址, 长度,,,,,, CRCL(V5), CRCH ，长度不能大于 60 个 WORD
         Dim RData() As Byte, i, DL, BL, Clength As UInt16
-        Dim PyAddr, PO As UInt16
+        Dim PyAddr As UInt16
         Dim Retries As Short
         Dim DataStart As Byte
         ReadWriteData = False
